@@ -204,8 +204,8 @@ Public Class frmEdit
         If radImage.Checked = True Then
             picAbyss.Visible = True
             lblMessage.Visible = False
+            lblType.Text = "Niffty Image"
         End If
-        lblType.Text = "Niffty Image"
     End Sub
 
     Private Sub chkVisibility_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkVisibility.CheckedChanged
