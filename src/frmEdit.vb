@@ -36,25 +36,27 @@ Public Class frmEdit
             lblMessage.BorderStyle = BorderStyle.None
         End If
 
-        ' Only the exact text "0" is caught. It is replaced so the Font constructor below gets a
-        ' positive size.
+        ' The exact text "0" is caught here, and any other size that is no positive number further
+        ' down. Each is replaced so the Font constructor below gets a positive size.
         If txtSize.Text = "0" Then
             txtSize.Text = "1"
             lblError.Text = "Sorry, But you can not use 0 as a font size"
         End If
 
-        If txtBorder.Text <> "3D" And txtBorder.Text <> "Single" And txtBorder.Text <> "None" Then
+        If txtBorder.Text <> "" And txtBorder.Text <> "3D" And txtBorder.Text <> "Single" And txtBorder.Text <> "None" Then
             txtBorder.Text = "None"
         End If
 
         If txtColor.Text = "" Then
             MsgBox("Please define a color", , "Oops")
         End If
-        ' An empty size is replaced with "1" before CSng runs. Any other non-numeric text makes
-        ' CSng throw.
+        ' An empty size, or one that is no positive number, is replaced with "1" before CSng runs.
         If txtSize.Text = "" Then
             txtSize.Text = "1"
             MsgBox("Please define a font size", , "Oops")
+        ElseIf Not IsNumeric(txtSize.Text) OrElse CSng(txtSize.Text) <= 0 Then
+            txtSize.Text = "1"
+            lblError.Text = "Sorry, But the font size must be above 0"
         End If
         If txtFont.Text = "" Then
             MsgBox("Please define a font type", , "Oops")

@@ -50,11 +50,16 @@ Public Class frmEditTests
         Assert.Equal("Your Message", Find("lblType").Text)
     End Sub
 
-    <Fact> Public Sub DisplayTurnsASizeOfZeroIntoOne()
+    <Fact> Public Sub DisplayTurnsASizeOfZeroOrNoPositiveNumberIntoOne()
         Display("Red", "0", "None")
         Assert.Equal("1", Find("txtSize").Text)
         Assert.Equal("Sorry, But you can not use 0 as a font size", Find("lblError").Text)
         Assert.Equal(1.0F, Find("lblMessage").Font.Size)
+        For Each size As String In {"0.0", "-5", "big"}
+            Display("Red", size, "None")
+            Assert.Equal("1", Find("txtSize").Text)
+            Assert.Equal("Sorry, But the font size must be above 0", Find("lblError").Text)
+        Next
     End Sub
 
     <Fact> Public Sub DisplayWritesAnUnknownBorderBackAsNoneAndKeepsTheBorder()
